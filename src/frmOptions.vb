@@ -137,6 +137,9 @@ Public Class frmOptions
         If licenseHide Then
             licenseHide = False
             RadioButtonLicense.Visible = False
+            ' Mono's table layout keeps a cell for a hidden control, so the License button leaves
+            ' the row that it shares with About.
+            TableLayoutPanel2.SetRow(RadioButtonLicense, 3)
             ' The height drops by one button row, e.g. 98 - 30 = 68.
             TableLayoutPanel2.Height -= RadioButtonLicense.Height
         End If

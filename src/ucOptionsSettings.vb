@@ -175,13 +175,13 @@ Public Class ucOptionsSettings
         ' This only warns. Because e.Cancel stays False, focus can still leave and the missing
         ' path is kept.
         If TextBoxWorkingFolder.Text <> "" AndAlso Not IO.Directory.Exists(TextBoxWorkingFolder.Text) Then
-            MsgBox("Folder to watch " & TextBoxWorkingFolder.Text & " does not exist!", vbExclamation, My.Application.Info.ProductName)
+            MsgBox("Working folder " & TextBoxWorkingFolder.Text & " does not exist!", vbExclamation, My.Application.Info.ProductName)
         End If
     End Sub
 
     Private Sub TextBoxPresentation_Validating(sender As Object, e As ComponentModel.CancelEventArgs) Handles TextBoxPresentation.Validating
         If TextBoxPresentation.Text <> "" AndAlso Not IO.Directory.Exists(TextBoxPresentation.Text) Then
-            MsgBox("Working folder " & TextBoxPresentation.Text & " does not exist!", vbExclamation, My.Application.Info.ProductName)
+            MsgBox("Folder to watch " & TextBoxPresentation.Text & " does not exist!", vbExclamation, My.Application.Info.ProductName)
         End If
 
     End Sub
