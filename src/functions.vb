@@ -51,7 +51,7 @@ Public Module Functions
 
                             ' Excludes the temporary copy named _TempShowPointPresentation plus
                             ' the file's own extension. This name match is case-sensitive.
-                            If oFileInfo.Name <> _TempShowPointPresentation & System.IO.Path.GetExtension(oFileInfo.Extension) Then
+                            If oFileInfo.Name <> _TempShowPointPresentation & oFileInfo.Extension Then
                                 ' Any other ScanOption value selects nothing, and the function
                                 ' returns Nothing.
                                 Select Case ScanOption
