@@ -124,20 +124,20 @@ Public Class ucOptionsSettings
 
         End Select
 
-        ccOpenFileDialogue = "Microsoft PowerPoint presentations|*.ppt;*.pps;*.pptx;*.pptm;*.ppsx;*.ppsm|All Files|*.*"
+        OpenFileDialogFilter = "Microsoft PowerPoint presentations|*.ppt;*.pps;*.pptx;*.pptm;*.ppsx;*.ppsm|All Files|*.*"
 
 
 
         Select Case Threading.Thread.CurrentThread.CurrentUICulture.ToString
             Case "de-AT", "de-CH", "de-DE", "de-LI", "de-LU"
-                ccOpenFileDialogue = "Microsoft PowerPoint-Präsentationen|*.ppt;*.pps;*.pptx;*.pptm;*.ppsx;*.ppsm|Alle Dateien|*.*"
+                OpenFileDialogFilter = "Microsoft PowerPoint-Präsentationen|*.ppt;*.pps;*.pptx;*.pptm;*.ppsx;*.ppsm|Alle Dateien|*.*"
 
             Case Else
 
         End Select
     End Sub
 
-    Dim ccOpenFileDialogue As String
+    Dim OpenFileDialogFilter As String
 
     Private Sub RadioButtonFreePowerPoint_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButtonFreePowerPoint.CheckedChanged
         ' The restart choice is only offered for the full program, so its buttons are greyed while
