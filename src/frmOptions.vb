@@ -139,7 +139,7 @@ Public Class frmOptions
             RadioButtonLicense.Visible = False
             ' Mono's table layout keeps a cell for a hidden control, so the License button leaves
             ' the row that it shares with About.
-            TableLayoutPanel2.SetRow(RadioButtonLicense, 3)
+            TableLayoutPanel2.SetRow(RadioButtonLicense, TableLayoutPanel2.RowCount)
             ' The height drops by one button row, e.g. 98 - 30 = 68.
             TableLayoutPanel2.Height -= RadioButtonLicense.Height
         End If
